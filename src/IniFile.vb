@@ -50,7 +50,6 @@ Public Class IniFile
         For i As Integer = 0 To lines.Count - 1
             Dim line As String = lines(i).Trim()
             If line.StartsWith("[") AndAlso line.EndsWith("]") Then
-                If inSection Then Exit For
                 inSection = String.Equals(line.Substring(1, line.Length - 2).Trim(), section, StringComparison.OrdinalIgnoreCase)
                 If inSection Then insertAt = i + 1
             ElseIf inSection AndAlso line.Contains("=") Then
