@@ -54,7 +54,7 @@ Partial Class frmSucc
         Me.ControlBox = False
         Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.txtmsg)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frmSucc"
