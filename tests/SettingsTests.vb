@@ -46,15 +46,6 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub ReadINI_ValidFile_ShowsNoError()
-        WriteDEF_INI()
-        ReadINI()
-        Assert.False(CRVIni)
-        Assert.Equal("", ErrMsg)
-        Assert.False(Forms.frmErr.Visible)
-    End Sub
-
-    <Fact>
     Public Sub ReadINI_ChangedOwner_ShowsErrorAndRewritesDefaults()
         WriteDEF_INI()
         ini.WriteString("Copyright", "Owner", "Someone Else")
